@@ -32,7 +32,7 @@ Public Class PrefForm
     End Sub
 
     Private Sub DisplayModeBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayModeBox.SelectedIndexChanged
-
+        My.Settings.DisplayMode = DisplayModeBox.Text
     End Sub
 
 End Class
