@@ -14,8 +14,7 @@ Public Class LoginForm
     End Sub
 
     Private Sub LoginForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Overrides CenterParent: sits 10 px inside the primary working area's bottom-right
-        ' corner, e.g. right 1920, width 232 gives X 1678.
+        ' Overrides CenterParent: sits 10 px inside the primary working area's bottom-right corner.
         Me.Location = New Point((Screen.PrimaryScreen.WorkingArea.Right - Me.Width - 10), Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height - 10)
 
         Form1.HideMe()

@@ -2,8 +2,7 @@ Public Class PrefForm
     Dim x_offset As Integer = 20
     Dim y_offset As Integer = 20
     Private Sub PrefForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Bottom-right of the primary working area, inset 20 pixels; e.g. Right 1920 gives X =
-        ' 1920 - 244 - 20 = 1656.
+        ' Bottom-right of the primary working area, inset by the offsets.
         Me.Location = New Point(Screen.PrimaryScreen.WorkingArea.Right - Me.Width - x_offset, Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height - y_offset)
     End Sub
 
